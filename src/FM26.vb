@@ -45,7 +45,7 @@ Public Class FM26
         ' used rows, rows 2 to 101 are read.
         For i = 1 To xll - 1
             ' Only recorded purchases paid in banknotes are kept.
-            If fichw.Range("AA" & (i + 1)).Value = "Enregistrée" And fichw.Range("AJ" & (i + 1)).Value = "Billet de banque" Then
+            If fichw.Range("AA" & (i + 1)).Value = "Enregistrée" And fichw.Range("AI" & (i + 1)).Value = "Billet de banque" Then
                 ' Ordre gives each currency a fixed rank from 0 for EUR to 15 for OMR.
                 Select Case fichw.Range("Z" & (i + 1)).Value
                     Case "EUR" : xordre = 0
@@ -356,7 +356,7 @@ Public Class FM26
         xlo.Visible = False
         fich1 = Application.StartupPath & "\achatcsv.csv"
         xlo.Workbooks.Open(fich1)
-        fichw = xlo.ActiveWorkbook.Worksheets("in")
+        fichw = xlo.ActiveWorkbook.Worksheets("achatcsv")
         xll = fichw.UsedRange.Rows.Count
         ReDim ide(xll)
         Dim achat, retours As Object

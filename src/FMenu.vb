@@ -31,12 +31,12 @@ Public Class FMenu
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        FAjA.Hide() : FAjC.Hide() : FAjV.Show() : Me.Hide()
+        FAjA03.Hide() : FAjC.Hide() : FAjV.Show() : Me.Hide()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         FAjC.Show()
-        FAjA.Hide() : FAjV.Hide()
+        FAjA03.Hide() : FAjV.Hide()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -81,6 +81,6 @@ Public Class FMenu
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        Form2.Show()
+        FM26.Show()
     End Sub
 End Class

@@ -30,6 +30,12 @@ Module Module1
     ''' Indexes run from 0 to 15, so this holds 16 values.
     ''' </summary>
     Public tabCrsA(15) As Double
+    ''' <summary>
+    ''' CMS26's running totals per currency: amounts in tab2 and MAD in tab3, at index ordre + 2.
+    ''' </summary>
+    Public tab2(14), tab3(14) As Object
+    Public xcodeD As String
+    Public xcoursA, xcoursV, xcommis As Double
 
     Sub connect()
         ' Opens BurC2026.mdb on cnx2, the target of Passer, while connectG opens ChangeG.mdb on
