@@ -63,6 +63,13 @@ Public Module Banc
         zone.FindForm().SelectNextControl(zone, True, True, True, True)
     End Sub
 
+    ''' <summary>Les valeurs d'une colonne de la grille du formulaire par défaut de ce nom, qui doit être visible.</summary>
+    Public Function Colonne(forme As String, nom As String) As Object()
+        Dim f As Form = Formes.GetType().GetProperty(forme).GetValue(Formes)
+        Assert.True(f.Visible)
+        Return f.Controls.OfType(Of DataGridView).Single().Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(nom).Value).ToArray()
+    End Function
+
     ''' <summary>Un clic de l'utilisateur : le bouton lève Click, que le formulaire traite.</summary>
     Public Sub Cliquer(bouton As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(bouton, {EventArgs.Empty})

@@ -63,10 +63,7 @@ Public Class M26Tests
         Bases()
         Executer("BC26", "INSERT INTO " & table & " (Devise) VALUES ('EUR'), ('USD')")
         Cliquer(Formes.FM26.Controls.Find(bouton, True)(0))
-        Dim f As Form = Formes.GetType().GetProperty(forme).GetValue(Formes)
-        Dim grille As DataGridView = f.Controls.OfType(Of DataGridView).Single()
-        Assert.True(f.Visible)
-        Assert.Equal({"EUR", "USD"}, grille.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Devise").Value))
+        Assert.Equal({"EUR", "USD"}, Colonne(forme, "Devise"))
     End Sub
 
     <Fact>

@@ -32,10 +32,7 @@ Public Class MenuTests
         Bases()
         Executer("BurC2026", "INSERT INTO " & table & " (CodeD) VALUES ('EUR'), ('USD')")
         Cliquer(Formes.FMenu.Controls.Find(bouton, True)(0))
-        Dim f As Form = Formes.GetType().GetProperty(forme).GetValue(Formes)
-        Dim grille As DataGridView = f.Controls.OfType(Of DataGridView).Single()
-        Assert.True(f.Visible)
-        Assert.Equal({"EUR", "USD"}, grille.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("CodeD").Value))
+        Assert.Equal({"EUR", "USD"}, Colonne(forme, "CodeD"))
     End Sub
 
     <Fact>
