@@ -139,17 +139,17 @@ Namespace Global.System.Data.OleDb
             Dim count As Integer = 0
             For Each row As DataRow In table.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
                 Dim command As New SqliteCommand("", connection)
+                ' An inserted or changed row gives its values first, in the order of the columns.
+                If row.RowState <> DataRowState.Deleted Then
+                    For Each column In columns
+                        command.Parameters.Add(New SqliteParameter With {.Value = row(column)})
+                    Next
+                End If
                 Select Case row.RowState
                     Case DataRowState.Added
                         command.CommandText = "INSERT INTO [" & name & "] (" & String.Join(", ", columns.Select(Function(c) "[" & c.ColumnName & "]")) & ") VALUES (" & String.Join(", ", columns.Select(Function(c) "?")) & ")"
-                        For Each column In columns
-                            command.Parameters.Add(New SqliteParameter With {.Value = row(column)})
-                        Next
                     Case DataRowState.Modified
                         command.CommandText = "UPDATE [" & name & "] SET " & String.Join(", ", columns.Select(Function(c) "[" & c.ColumnName & "] = ?")) & " WHERE [" & key & "] = ?"
-                        For Each column In columns
-                            command.Parameters.Add(New SqliteParameter With {.Value = row(column)})
-                        Next
                         command.Parameters.Add(New SqliteParameter With {.Value = row(key, DataRowVersion.Original)})
                     Case DataRowState.Deleted
                         command.CommandText = "DELETE FROM [" & name & "] WHERE [" & key & "] = ?"
@@ -158,10 +158,7 @@ Namespace Global.System.Data.OleDb
                 count += command.ExecuteNonQuery()
                 If row.RowState = DataRowState.Added AndAlso table.Columns.Contains(key) Then
                     ' The new row takes the key that the database gave it.
-                    Dim readOnlyKey As Boolean = table.Columns(key).ReadOnly
-                    table.Columns(key).ReadOnly = False
                     row(key) = New SqliteCommand("SELECT last_insert_rowid()", connection).ExecuteScalar()
-                    table.Columns(key).ReadOnly = readOnlyKey
                 End If
                 row.AcceptChanges()
             Next
