@@ -115,7 +115,7 @@ Partial Public Class FCommis
             dtr("CodeD") = dtt1.Rows(i)("CodeD")
             dtr("MontantAcheté") = dtt1.Rows(i)("MontantAcheté")
             dtr("CoursAppliqué") = dtt1.Rows(i)("CoursAppliqué")
-            dtr("ContreValDH") = dtt1.Rows(i)("CoursAppliqué")
+            dtr("ContreValDH") = dtt1.Rows(i)("ContreValDH")
 
             dts.Tables("journal").Rows.Add(dtr)
 
@@ -134,7 +134,7 @@ Partial Public Class FCommis
             dtr("CodeD") = dtt2.Rows(i)("CodeD")
             dtr("MontantVendu") = dtt2.Rows(i)("MontantVendu")
             dtr("CoursAppliqué") = dtt2.Rows(i)("CoursAppliqué")
-            dtr("ContreValDH") = dtt2.Rows(i)("CoursAppliqué")
+            dtr("ContreValDH") = dtt2.Rows(i)("ContreValDH")
 
             dts.Tables("journal").Rows.Add(dtr)
 

@@ -68,6 +68,10 @@ Partial Public Class FCommis
             Next
         Next
         'Debut Tableau GL
+        ' Currency codes by ordre, ranked as FM26 ranks them at import.
+        For nd = 0 To 15
+            tab1(2, nd) = Split("EUR USD CAD GBP GIP CHF DKK SEK NOK SAR KWD AED QAR BHD JPY OMR")(nd)
+        Next
         '*********************
 
 
@@ -161,12 +165,12 @@ Partial Public Class FCommis
             Else
                 xcoursA = tab1(3, xi)
             End If
-            If momcompt = True Then xcoursA = tab3(xi + 2) / tab2(xi + 2)
+            If momcompt = True And tab2(xi + 2) > 0 Then xcoursA = tab3(xi + 2) / tab2(xi + 2)
             dtt.Rows(xi)("ordre") = xordre
             dtt.Rows(xi)("devise") = xcodeD
             dtt.Rows(xi)("achat") = tab2(xi + 2)
             dtt.Rows(xi)("totach") = tab3(xi + 2)
-            dtt.Rows(xi)("CoursA") = tab3(xi + 2) / tab2(xi + 2)
+            dtt.Rows(xi)("CoursA") = If(tab2(xi + 2) > 0, tab3(xi + 2) / tab2(xi + 2), xcoursA)
         Next
         'Vente
         cmdb = New OleDbCommandBuilder(dta)
@@ -211,7 +215,7 @@ Partial Public Class FCommis
 
             dtt.Rows(xi)("vente") = tab2(xi + 2)
             dtt.Rows(xi)("totvent") = tab3(xi + 2)
-            dtt.Rows(xi)("CoursV") = tab3(xi + 2) / tab2(xi + 2)
+            dtt.Rows(xi)("CoursV") = xcoursV
         Next
         cmdb = New OleDbCommandBuilder(dta)
         dta.Update(dts, "tmpD")
@@ -257,7 +261,7 @@ Partial Public Class FCommis
 
             dtt.Rows(xi)("ventBnk") = tab2(xi + 2)
             dtt.Rows(xi)("totBnk") = tab3(xi + 2)
-            dtt.Rows(xi)("CoursBNK") = tab3(xi + 2) / tab2(xi + 2)
+            dtt.Rows(xi)("CoursBNK") = If(tab2(xi + 2) > 0, tab3(xi + 2) / tab2(xi + 2), kbnk)
             If xordre = 6 Or xordre = 7 Or xordre = 8 Or xordre = 14 Then
             End If
             If dtt.Rows(xi)("ventBnk") + dtt.Rows(xi)("vente") = dtt.Rows(xi)("achat") Then

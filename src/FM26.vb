@@ -7,9 +7,9 @@ Imports System.IO
 Public Class FM26
     Public fich1, fich2, fich3
     Public Sub importD()
-        ' Any failing statement is skipped and the next one runs, including the Excel calls and
-        ' the database updates.
-        On Error Resume Next
+        ' A failing statement stops the import: Excel is closed and the error shown instead of the
+        ' success message. A missing workbook or sheet stops it before its table is emptied.
+        On Error GoTo Erreur
         Dim xlo As New Microsoft.Office.Interop.Excel.Application
         Dim xll As Integer
         Dim fichw As Microsoft.Office.Interop.Excel.Worksheet
@@ -64,6 +64,7 @@ Public Class FM26
                     Case "BHD" : xordre = 13
                     Case "JPY" : xordre = 14
                     Case "OMR" : xordre = 15
+                    Case Else : xordre = 20
                 End Select
 
                 dtr = dts1.Tables("achat").NewRow
@@ -106,7 +107,7 @@ Public Class FM26
         For i = 1 To xll - 1
             ' Sales are kept only when their status is recorded.
             If fichw.Range("AJ" & (i + 1)).Value = "Enregistrée" Then
-                Select Case fichw.Range("Z" & (i + 1)).Value
+                Select Case fichw.Range("AU" & (i + 1)).Value
                     Case "EUR" : xordre = 0
                     Case "USD" : xordre = 1
                     Case "CAD" : xordre = 2
@@ -123,6 +124,7 @@ Public Class FM26
                     Case "BHD" : xordre = 13
                     Case "JPY" : xordre = 14
                     Case "OMR" : xordre = 15
+                    Case Else : xordre = 20
                 End Select
 
                 dtr = dts1.Tables("vente").NewRow
@@ -157,7 +159,7 @@ Public Class FM26
         For i = 1 To xll - 1
             ' Transfers are kept only when their status is finalised.
             If fichw.Range("P" & (i + 1)).Value = "Finalisée" Then
-                Select Case fichw.Range("Z" & (i + 1)).Value
+                Select Case fichw.Range("X" & (i + 1)).Value
                     Case "EUR" : xordre = 0
                     Case "USD" : xordre = 1
                     Case "CAD" : xordre = 2
@@ -174,6 +176,7 @@ Public Class FM26
                     Case "BHD" : xordre = 13
                     Case "JPY" : xordre = 14
                     Case "OMR" : xordre = 15
+                    Case Else : xordre = 20
                 End Select
 
                 dtr = dts1.Tables("cession").NewRow
@@ -189,10 +192,12 @@ Public Class FM26
                 dta1.Update(dts1, "cession")
             End If
         Next i
+Erreur:
         ' With alerts off, closing every open workbook asks no question about saving.
         xlo.DisplayAlerts = False
         xlo.Workbooks.Close()
         xlo.Application.Quit()
+        If Err.Number <> 0 Then MsgBox("Import interrompu : " & Err.Description) : Exit Sub
         MsgBox("Données Importées")
     End Sub
 
@@ -298,7 +303,7 @@ Public Class FM26
         Dim csvFile As String = "C:\data\test.csv"
         Dim csvFileModified As String = "C:\data\test_modifie.csv"
         fich1 = Application.StartupPath() & "\achatcsv.csv"
-        fich2 = Application.StartupPath() & "\achatcsv2.xlsx"
+        fich2 = Application.StartupPath() & "\achatcsv2.csv"
 
         Dim lines As String() = File.ReadAllLines(fich1)
 
@@ -348,7 +353,7 @@ Public Class FM26
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        On Error Resume Next
+        On Error GoTo Erreur
         Dim xlo As New Microsoft.Office.Interop.Excel.Application
         Dim xll, comptP As Integer
         Dim fichw As Microsoft.Office.Interop.Excel.Worksheet
@@ -366,8 +371,9 @@ Public Class FM26
         Dim jj As Integer
         For i = 1 To xll
             achat = fichw.Range("A" & (i + 1)).Value
-            ' Characters are collected field by field, the buffer being emptied at each semicolon,
-            ' so only the current field is tested.
+            recherch = ""
+            ' Characters are collected field by field, the buffer being emptied at each row and
+            ' each semicolon, so only the current field is tested.
             For j = 0 To Len(achat) - 1
                 If Mid(achat, j + 1, 1) <> ";" Then
                     recherch = recherch & Mid(achat, j + 1, 1)
@@ -384,10 +390,12 @@ Public Class FM26
                 End If
             Next j
         Next i
-        MsgBox(comptP - 1)
+        MsgBox(comptP)
+Erreur:
         ' Fermer le classeur sans enregistrer les modifications
         xlo.DisplayAlerts = False
         xlo.Workbooks.Close()
         xlo.Application.Quit()
+        If Err.Number <> 0 Then MsgBox("Lecture interrompue : " & Err.Description)
     End Sub
 End Class

@@ -2,8 +2,8 @@ Imports System.Data.OleDb
 Module Module1
 
     ''' <summary>
-    ''' These connections are shared by every form. Each connect sub replaces the object in its
-    ''' variable.
+    ''' These connections are shared by every form. Each connect sub closes the connection in its
+    ''' variable and replaces it with a new one.
     ''' </summary>
     Public cnx, cnx1, cnx2, cnx3, cnxF As OleDbConnection
     Public cmd, cmd1, cmd2, cmd3, cmdE, cmdv, cmdBnk, cmdTmpD As OleDbCommand
@@ -41,18 +41,21 @@ Module Module1
         ' Opens BurC2026.mdb on cnx2, the target of Passer, while connectG opens ChangeG.mdb on
         ' cnx1, the source. conn holds whichever of connect and connect26 ran last.
         conn = "provider = microsoft.jet.oledb.4.0 ; data source = " & Application.StartupPath & "\BurC2026.mdb;"
+        If cnx2 IsNot Nothing Then cnx2.Close()
         cnx2 = New OleDbConnection
         cnx2.ConnectionString = conn
         cnx2.Open()
     End Sub
     Sub connect26()
         conn = "provider = microsoft.jet.oledb.4.0 ; data source = " & Application.StartupPath & "\BC26.mdb;"
+        If cnx IsNot Nothing Then cnx.Close()
         cnx = New OleDbConnection
         cnx.ConnectionString = conn
         cnx.Open()
     End Sub
     Sub connectG()
         conn1 = "provider = microsoft.jet.oledb.4.0 ; data source = " & Application.StartupPath & "\ChangeG.mdb;"
+        If cnx1 IsNot Nothing Then cnx1.Close()
         cnx1 = New OleDbConnection
         cnx1.ConnectionString = conn1
         cnx1.Open()
@@ -484,6 +487,8 @@ Module Module1
         '------------------------------------------------------------------Fin table etablis
         Form1.Hide()
         MsgBox("Données Passées! ")
+        cnx1.Close()
+        cnx2.Close()
         cnx1 = Nothing
         cnx2 = Nothing
     End Sub

@@ -8,11 +8,11 @@ Public Class CommissionTests
         Executer("BC26", "INSERT INTO " & table & " (DateO, Heure, Ordre, Devise, Montant, Cours, MAD) VALUES (?, '10:00', ?, ?, ?, ?, ?)", jour, ordre, devise, montant, mad / montant, mad)
     End Sub
 
-    ' Le menu ouvre FCommis ; l'utilisateur choisit du 1er au 31 juillet 2026 puis clique.
-    Private Shared Sub Periode(bouton As String)
+    ' Le menu ouvre FCommis ; l'utilisateur choisit la période (du 1er au 31 juillet 2026) puis clique.
+    Private Shared Sub Periode(bouton As String, Optional du As Date = #7/1/2026#, Optional au As Date = #7/31/2026#)
         Cliquer(Formes.FMenu.Button8)
-        Formes.FCommis.DateTimePicker1.Value = New Date(2026, 7, 1)
-        Formes.FCommis.DateTimePicker2.Value = New Date(2026, 7, 31)
+        Formes.FCommis.DateTimePicker1.Value = du
+        Formes.FCommis.DateTimePicker2.Value = au
         Cliquer(Formes.FCommis.Controls(bouton))
     End Sub
 
@@ -29,8 +29,8 @@ Public Class CommissionTests
         Periode("Button1")
         Dim tmpD = Lire("BC26", "SELECT * FROM tmpD ORDER BY ordre")
         Dim eur As DataRow = tmpD.Rows(0)
-        Assert.Equal(New Object() {1000.0, 10800.0, 10.8, 600.0, 6600.0, 11.0, 400.0, 4350.0, 10.88},
-                     {eur("achat"), eur("totach"), eur("CoursA"), eur("vente"), eur("totvent"), eur("CoursV"), eur("ventBnk"), eur("totBnk"), eur("CoursBNK")})
+        Assert.Equal(New Object() {"EUR", 1000.0, 10800.0, 10.8, 600.0, 6600.0, 11.0, 400.0, 4350.0, 10.88},
+                     {eur("devise"), eur("achat"), eur("totach"), eur("CoursA"), eur("vente"), eur("totvent"), eur("CoursV"), eur("ventBnk"), eur("totBnk"), eur("CoursBNK")})
         ' Ventes et cessions égalent les achats : la marge est 6 600 + 4 350 - 10 800.
         Assert.Equal(150.0, CDbl(eur("Commis")), 6)
         For Each ligne As DataRow In tmpD.Rows
@@ -54,6 +54,24 @@ Public Class CommissionTests
         Assert.Equal(0.24, CDbl(gbp("Commis")), 6)
     End Sub
 
+    ' Du 1er janvier au 1er décembre de l'année en cours, CMS26 prend la moyenne des achats telle quelle.
+    <Theory>
+    <InlineData(1, 7, 31, 7)>
+    <InlineData(1, 1, 1, 12)>
+    Public Sub SansAchatVenteOuCessionLeTauxEstCeluiDeRepliEtLaMargeUnNombre(jour1 As Integer, mois1 As Integer, jour2 As Integer, mois2 As Integer)
+        Bases()
+        Dim an As Integer = Today.Year
+        Operation("achat", New Date(an, 7, 2), 0, "EUR", 1000, 10800)
+        Operation("vente", New Date(an, 7, 3), 0, "EUR", 600, 6600)
+        Operation("achat", New Date(an, 7, 2), 1, "USD", 100, 1000)
+        Operation("vente", New Date(an, 7, 3), 3, "GBP", 1, 11)
+        Periode("Button1", New Date(an, mois1, jour1), New Date(an, mois2, jour2))
+        Dim tmpD = Lire("BC26", "SELECT CoursA, CoursV, CoursBNK, Commis FROM tmpD WHERE ordre IN (0, 1, 3) ORDER BY ordre")
+        ' EUR sans cession : 600 x (11,00 - 10,80) ; USD jamais vendu ; GBP jamais acheté.
+        Assert.Equal(New Double() {10.8, 11.0, 0.0, 120.0, 10.0, 0.0, 0.0, 0.0, 0.0, 11.0, 0.0, 11.0},
+                     tmpD.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray).Select(Function(v) Math.Round(CDbl(v), 6)))
+    End Sub
+
     <Theory>
     <InlineData("Button3", "achat", "JOURNAL DES OPERATION D'ACHAT")>
     <InlineData("Button4", "vente", "JOURNAL DES OPERATION DE VENTE")>
@@ -74,13 +92,13 @@ Public Class CommissionTests
     Public Sub LeJournalReprendLesAchatsEtVentesDeLaPeriodeDansBurC2026()
         Bases()
         For Each jour In {New Date(2026, 6, 30), New Date(2026, 7, 1), New Date(2026, 7, 31), New Date(2026, 8, 1)}
-            Executer("BurC2026", "INSERT INTO Achat (DateO, CodeD, MontantAcheté) VALUES (?, 'EUR', ?)", jour, jour.Day)
-            Executer("BurC2026", "INSERT INTO Vente (DateO, CodeD, MontantVendu) VALUES (?, 'USD', ?)", jour, jour.Day)
+            Executer("BurC2026", "INSERT INTO Achat (DateO, CodeD, MontantAcheté, CoursAppliqué, ContreValDH) VALUES (?, 'EUR', ?, 10, ?)", jour, jour.Day, 10 * jour.Day)
+            Executer("BurC2026", "INSERT INTO Vente (DateO, CodeD, MontantVendu, CoursAppliqué, ContreValDH) VALUES (?, 'USD', ?, 11, ?)", jour, jour.Day, 11 * jour.Day)
         Next
         Executer("BurC2026", "INSERT INTO journal (CodeD) VALUES ('GBP')")
         Periode("Button2")
-        Dim lignes = Lire("BurC2026", "SELECT CodeD, MontantAcheté, MontantVendu FROM journal WHERE CodeD IS NOT NULL ORDER BY Num")
-        Assert.Equal(New Object() {"EUR", 1.0, DBNull.Value, "EUR", 31.0, DBNull.Value, "USD", DBNull.Value, 1.0, "USD", DBNull.Value, 31.0},
+        Dim lignes = Lire("BurC2026", "SELECT CodeD, MontantAcheté, MontantVendu, ContreValDH FROM journal WHERE CodeD IS NOT NULL ORDER BY Num")
+        Assert.Equal(New Object() {"EUR", 1.0, DBNull.Value, 10.0, "EUR", 31.0, DBNull.Value, 310.0, "USD", DBNull.Value, 1.0, 11.0, "USD", DBNull.Value, 31.0, 341.0},
                      lignes.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray))
         Assert.True(Formes.FJour.Visible)
     End Sub

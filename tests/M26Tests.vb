@@ -33,11 +33,11 @@ Public Class M26Tests
                {"Z=USD", "AA=Annulée", "AI=Billet de banque", "AJ=50", "AK=10", "AL=500"},
                {"Z=USD", "AA=Enregistrée", "AI=Carte Bancaire", "AJ=70", "AK=10", "AL=700"})
         Export("vente.xlsx", "operation_vente_view",
-               {"Z=GBP", "AJ=Enregistrée", "AU=GBP", "AW=600", "AV=12", "AS=7200"},
-               {"Z=EUR", "AJ=Annulée", "AU=EUR", "AW=1", "AV=11", "AS=11"})
+               {"AJ=Enregistrée", "AU=GBP", "AW=600", "AV=12", "AS=7200"},
+               {"AJ=Annulée", "AU=EUR", "AW=1", "AV=11", "AS=11"})
         Export("cession.xlsx", "operation_cession_view",
-               {"Z=JPY", "P=Finalisée", "X=JPY", "AA=400", "AB=0.07", "Y=28"},
-               {"Z=EUR", "P=En cours", "X=EUR", "AA=9", "AB=10", "Y=90"})
+               {"P=Finalisée", "X=JPY", "AA=400", "AB=0.07", "Y=28"},
+               {"P=En cours", "X=EUR", "AA=9", "AB=10", "Y=90"})
     End Sub
 
     <Fact>
@@ -53,6 +53,18 @@ Public Class M26Tests
         For Each table In attendu.Keys
             Assert.Equal(attendu(table), Lire("BC26", "SELECT DateO, Ordre, Devise, Montant, Cours, MAD FROM " & table).Rows.Cast(Of DataRow).Single().ItemArray)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub UnClasseurManquantArreteLImportSansViderSaTable()
+        Bases()
+        Exports()
+        IO.File.Delete(Chemin("vente.xlsx"))
+        Executer("BC26", "INSERT INTO vente (Devise) VALUES ('CHF')")
+        Dim textes = Dialogues(Sub() Cliquer(Formes.FM26.Button1))
+        Assert.StartsWith("Import interrompu : ", textes.Single())
+        Assert.Equal("EUR", Lire("BC26", "SELECT Devise FROM achat").Rows(0)(0))
+        Assert.Equal("CHF", Lire("BC26", "SELECT Devise FROM vente").Rows.Cast(Of DataRow).Single()(0))
     End Sub
 
     <Theory>
@@ -105,14 +117,16 @@ Public Class M26Tests
         Bases()
         IO.File.WriteAllLines(Chemin("achatcsv.csv"), {"Num,Paiement", "1,Billet"})
         Assert.Equal({"Conversion terminée"}, Dialogues(Sub() Cliquer(Formes.FM26.Button3)))
-        Assert.Equal({"Num;Paiement", "1;Billet"}, IO.File.ReadAllLines(Chemin("achatcsv2.xlsx")))
+        Assert.Equal({"Num;Paiement", "1;Billet"}, IO.File.ReadAllLines(Chemin("achatcsv2.csv")))
     End Sub
 
     <Fact>
-    Public Sub LeBouton15CompteLesLignesPayeesParCarteMoinsUne()
+    Public Sub LeBouton15CompteLesLignesPayeesParCarte()
         Bases()
-        IO.File.WriteAllLines(Chemin("achatcsv.csv"), {"Num;Paiement;Montant", "1;Carte Bancaire;500", "2;Billet de banque;300", "3;Carte Bancaire;200", "4;Carte Bancaire;100"})
-        Assert.Equal({"2"}, Dialogues(Sub() Cliquer(Formes.FM26.Button15)))
+        IO.File.WriteAllLines(Chemin("achatcsv.csv"), {"Paiement;Num;Montant", "Carte Bancaire;1;500", "Billet de banque;2;300", "Carte Bancaire;3;200", "4;Carte Bancaire;100"})
+        Assert.Equal({"3"}, Dialogues(Sub() Cliquer(Formes.FM26.Button15)))
+        IO.File.Delete(Chemin("achatcsv.csv"))
+        Assert.StartsWith("Lecture interrompue : ", Dialogues(Sub() Cliquer(Formes.FM26.Button15)).Single())
     End Sub
 
     <Fact>
