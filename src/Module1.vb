@@ -72,8 +72,8 @@ Module Module1
     End Sub
     Sub Quitter()
 
-        Dim sooK As System.Diagnostics.Process() = System.Diagnostics.Process.GetProcessesByName("Gchange18")
-        Dim bech As System.Diagnostics.Process
+        Dim instances As System.Diagnostics.Process() = System.Diagnostics.Process.GetProcessesByName("Gchange18")
+        Dim instance As System.Diagnostics.Process
         Dim Wide As Integer = 0
         Dim ch As String
         Dim vach As Integer = 0
@@ -107,10 +107,10 @@ Module Module1
 
         End
         Dim co As Integer = 0
-        For Each bech In sooK
+        For Each instance In instances
             co = co + 1
         Next
-        If co > 1 Then bech.Kill()
+        If co > 1 Then instance.Kill()
         Dim TI1 As Integer = 0
         Dim Tab() As Process
         For Each pp As Process In Process.GetProcessesByName("EXCEL.EXE")
