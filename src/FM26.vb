@@ -327,10 +327,9 @@ Erreur:
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Dim xlApp = CreateObject("Excel.Application")
-        Dim xlWb = Nothing
         fich1 = Application.StartupPath() & "\achatcsv.csv"
         ' The workbook is left open and Excel made visible so the user can work on it.
-        xlWb = xlApp.Workbooks.Open(fich1)
+        xlApp.Workbooks.Open(fich1)
 
         ' montrer le classeur dans Excel
         xlApp.Visible = True

@@ -15,10 +15,9 @@ Public Class FMenu
         ' every row is marked deleted.
         connect() : sql = "select * from journal" : cmd = New OleDb.OleDbCommand(sql) : dta = New OleDb.OleDbDataAdapter(cmd)
         cmd.Connection = cnx2 : dts.Clear() : dta.Fill(dts, "journal") : dtt = dts.Tables("journal")
-        Dim x3 As Integer = dtt.Rows.Count
         ' Delete only marks rows loaded unchanged, so they stay in the collection and the index
         ' loop reaches each one.
-        For i As Integer = 0 To x3 - 1
+        For i As Integer = 0 To dtt.Rows.Count - 1
             dtt.Rows(i).Delete()
         Next
         ' The command builder can only write the deletes if the journal query returns a primary
